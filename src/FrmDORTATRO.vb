@@ -25,6 +25,10 @@ Public Class FrmDORTATRO
         cmbMode.SelectedIndex = G_SyncMode
     End Sub
 
+    Private Sub cmbMode_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbMode.SelectedIndexChanged
+        G_SyncMode = cmbMode.SelectedIndex
+    End Sub
+
     Private Sub FrmDORTATRO_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Resize
         Dim dItop As Integer = 32
 
