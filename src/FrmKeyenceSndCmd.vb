@@ -86,7 +86,7 @@ Public Class FrmKeyenceSndCmd
         Dim locStrMsg As String = ""
 
         ' Reads use the signed type, unlike the writes above.
-        locStrMsg = "RD DM" & DoKeyenceMakeMemoryAdrStr(Loc_MemoryAdr) & "." & Loc_TypeD & " " & DoKeyenceMakeDataStr(Loc_Data, Loc_TypeD)
+        locStrMsg = "RD DM" & DoKeyenceMakeMemoryAdrStr(Loc_MemoryAdr) & "." & Loc_TypeD
         FrmMain.DoKeyenceSendCMD(locStrMsg)
     End Sub
 End Class

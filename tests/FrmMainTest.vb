@@ -103,7 +103,7 @@ Public Class FrmMainTest
         server.Join(5000)
         Assert.Equal({"ST MR00000", "RS MR00000", "WR DM00000.U 00000",
                       "WRS DM00000.U 00000 00000 00000 00000 00000 00000 00000 00000 00000 00000",
-                      "RD DM00000.D +00000"}, received)
+                      "RD DM00000.D"}, received)
         For i = 1 To 5
             Assert.Contains("受信: OK" & i & vbCrLf, frm.txtLog.Text)
         Next

@@ -48,6 +48,7 @@ Module Program
                     Next
                     Return "OK"
                 Case "RD"
+                    If parts.Length <> 2 Then Return "E1"
                     Dim word As Integer = 0
                     DataMemory.TryGetValue(DmAddress(parts(1)), word)
                     If Not parts(1).EndsWith(".D") Then Return word.ToString("00000")
