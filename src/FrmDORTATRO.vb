@@ -30,12 +30,12 @@ Public Class FrmDORTATRO
     End Sub
 
     Private Sub FrmDORTATRO_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Resize
-        Dim dItop As Integer = 32
+        Dim locPictureTop As Integer = 32
 
-        PictureBox1.Top = dItop
+        PictureBox1.Top = locPictureTop
         PictureBox1.Left = 0
         PictureBox1.Width = Me.Width
-        PictureBox1.Height = Me.Height - dItop - 10
+        PictureBox1.Height = Me.Height - locPictureTop - 10
 
 
     End Sub
